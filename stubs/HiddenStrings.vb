@@ -1,10 +1,10 @@
 ' Stand-in for the hidden-string helper that a code protector puts into the program's build.
 ' It decodes nothing: it hands back the string's number as text, so that its callers run.
-Namespace aF62TLS6W3jJxh8mW0
+Namespace Protection
 
-    Friend Class vKcHUtTK7TQUATtIVU
+    Friend Class HiddenStrings
 
-        Friend Shared Function YqvhaNsNeR(id As Integer) As String
+        Friend Shared Function GetString(id As Integer) As String
             Return id.ToString()
         End Function
     End Class

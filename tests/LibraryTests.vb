@@ -11,7 +11,7 @@ Public Class LibraryTests
     Public Sub ManagerIsMadeOnceOverTheLibrary()
         Dim manager = App.Localization.ResourceAccessor.Manager
         Assert.Same(manager, App.Localization.ResourceAccessor.Manager)
-        Assert.Equal(aF62TLS6W3jJxh8mW0.vKcHUtTK7TQUATtIVU.YqvhaNsNeR(670), manager.BaseName)
+        Assert.Equal(Protection.HiddenStrings.GetString(670), manager.BaseName)
         Dim mainAssembly = GetType(Resources.ResourceManager).GetField("MainAssembly", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Assert.Same(GetType(Themes.ControlType).Assembly, mainAssembly.GetValue(manager))
     End Sub

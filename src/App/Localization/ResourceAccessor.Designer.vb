@@ -19,7 +19,7 @@ Namespace App.Localization
         Friend ReadOnly Property Manager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager(aF62TLS6W3jJxh8mW0.vKcHUtTK7TQUATtIVU.YqvhaNsNeR(670), GetType(ResourceAccessor).Assembly)
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager(Protection.HiddenStrings.GetString(670), GetType(ResourceAccessor).Assembly)
                     resourceMan = temp
                 End If
                 Return resourceMan
